@@ -506,6 +506,10 @@ Public Class Form1
         SaveCurrentTagToolStripMenuItem.PerformClick()
     End Sub
 
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
     Private Sub SaveTagAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim savea As New FolderBrowserDialog
         If savea.ShowDialog = Windows.Forms.DialogResult.Cancel Then

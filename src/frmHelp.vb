@@ -1,0 +1,3 @@
+Public Class frmHelp
+
+End Class
