@@ -16,8 +16,7 @@ Public Class Form1
 
     ''' <summary>
     ''' Loads the 56 colour bytes of the chosen tag into the text boxes, then redraws every preview.
-    ''' The title, t and path are set before reading, so they already name the new file if the read
-    ''' fails.
+    ''' A file too short to hold them all is refused before the title, t, path or any box changes.
     ''' </summary>
     Private Sub OpenunhiTagToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenunhiTagToolStripMenuItem.Click
         Dim no As New OpenFileDialog
@@ -33,6 +32,10 @@ Public Class Form1
         Dim file As String = no.FileName
         file2 = New FileInfo(file)
         oname = file2.Name
+        If file2.Length < 784 Then
+            MsgBox("'" + oname + "' is too short to be a UNHI tag", , "Error")
+            Exit Sub
+        End If
         Me.Text = "UNHI editor - " + oname
         t = oname
         path = no.FileName
@@ -46,9 +49,6 @@ Public Class Form1
             ' opaque orange.
             offset = 192
             NewFs1.Seek(offset, SeekOrigin.Begin)
-            ' ReadByte returns -1 once the stream is past its end. A file shorter than 784 bytes
-            ' therefore puts "-1" in the remaining boxes, and the FromArgb calls after the Using
-            ' block then throw.
             tSBb.Text = NewFs1.ReadByte
             offset = 193
             NewFs1.Seek(offset, SeekOrigin.Begin)
@@ -296,16 +296,15 @@ Public Class Form1
 
     Private Sub SaveCurrentTagToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveCurrentTagToolStripMenuItem.Click
         Try
-            ' FileMode.Open with write access keeps the file's length and every other byte. Only
-            ' the 56 colour bytes below are overwritten, and the file at path must already exist.
-            Using fs As FileStream = New FileStream(path, FileMode.Open, FileAccess.Write)
+            ' The tag at path is read whole and written back only once all 56 colour bytes below
+            ' are set, so it keeps its length and every other byte, and a bad value leaves it as it was.
+            Using fs As New MemoryStream(File.ReadAllBytes(path))
                 ' This redraws the previews first. A bad value shows the preview error box here
                 ' but does not stop the save, so the same value fails again at its CInt below.
                 RefreshColorsToolStripMenuItem.PerformClick()
                 Dim offset As Integer
 
-                ' Bytes are written one at a time in this order. A failure partway leaves the
-                ' earlier bytes already changed in the file and the later ones untouched.
+                ' Bytes are set one at a time in this order.
                 offset = 192
                 fs.Seek(offset, SeekOrigin.Begin)
                 ' WriteByte takes a Byte, so the Integer from CInt is narrowed. Text that is not a
@@ -486,6 +485,7 @@ Public Class Form1
                 offset = 783
                 fs.Seek(offset, SeekOrigin.Begin)
                 fs.WriteByte(CInt(tMS1fa.Text))
+                File.WriteAllBytes(path, fs.ToArray())
             End Using
 
             ' Reached only if all 56 writes succeeded. t is the name from the last open, not
@@ -494,7 +494,7 @@ Public Class Form1
         Catch ex As Exception
             ' Every exception in the save lands here. That includes path still being Nothing
             ' before any tag is opened, as well as a bad value in one of the boxes.
-            MsgBox("Make sure a tag is loaded", , "Error")
+            MsgBox("Make sure a tag is loaded and all values are numbers between zero and 255." + vbCrLf + ex.Message, , "Error")
         End Try
 
     End Sub
@@ -523,10 +523,11 @@ Public Class Form1
 
     ''' <summary>
     ''' Each preview box follows the same pattern: pick a colour, then copy the shared fields into
-    ''' its own row's boxes. The boxes are what gets saved, not the preview colour.
+    ''' its own row's boxes. A cancelled pick leaves the row as it was. The boxes are what gets
+    ''' saved, not the preview colour.
     ''' </summary>
     Private Sub pbSB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbSB.Click
-        PickColor()
+        If Not PickColor() Then Exit Sub
         pbSB.BackColor = pb
         tSBa.Text = a
         tSBr.Text = r
@@ -536,11 +537,12 @@ Public Class Form1
 
     ''' <summary>
     ''' Shows the colour dialog and stores the choice in pb and in a, r, g, b as text. These fields
-    ''' are set only when the dialog returns OK.
+    ''' are set only when the dialog returns OK, and only then does it return True.
     ''' </summary>
-    Sub PickColor()
+    Function PickColor() As Boolean
         With ColorDialog1
-            If .ShowDialog() = Windows.Forms.DialogResult.OK Then
+            PickColor = .ShowDialog() = Windows.Forms.DialogResult.OK
+            If PickColor Then
                 pb = .Color
                 ' ColorDialog has no alpha control, so a picked colour always gives an alpha of
                 ' 255 here.
@@ -550,10 +552,10 @@ Public Class Form1
                 b = .Color.B
             End If
         End With
-    End Sub
+    End Function
 
     Private Sub pbSF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbSF.Click
-        PickColor()
+        If Not PickColor() Then Exit Sub
         pbSF.BackColor = pb
         tSFa.Text = a
         tSFr.Text = r
@@ -562,7 +564,7 @@ Public Class Form1
     End Sub
 
     Private Sub pbSM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbSM.Click
-        PickColor()
+        If Not PickColor() Then Exit Sub
         pbSM.BackColor = pb
         tSMa.Text = a
         tSMr.Text = r
@@ -571,7 +573,7 @@ Public Class Form1
     End Sub
 
     Private Sub pbSPM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbSPM.Click
-        PickColor()
+        If Not PickColor() Then Exit Sub
         pbSPM.BackColor = pb
         tSPMa.Text = a
         tSPMr.Text = r
@@ -580,7 +582,7 @@ Public Class Form1
     End Sub
 
     Private Sub pbSPF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbSPF.Click
-        PickColor()
+        If Not PickColor() Then Exit Sub
         pbSPF.BackColor = pb
         tSPFa.Text = a
         tSPFr.Text = r
@@ -589,7 +591,7 @@ Public Class Form1
     End Sub
 
     Private Sub pbSPD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbSPD.Click
-        PickColor()
+        If Not PickColor() Then Exit Sub
         pbSPD.BackColor = pb
         tSPDa.Text = a
         tSPDr.Text = r
@@ -598,7 +600,7 @@ Public Class Form1
     End Sub
 
     Private Sub pbHPm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbHPm.Click
-        PickColor()
+        If Not PickColor() Then Exit Sub
         pbHPm.BackColor = pb
         tHPma.Text = a
         tHPmr.Text = r
@@ -607,7 +609,7 @@ Public Class Form1
     End Sub
 
     Private Sub pbHPY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbHPY.Click
-        PickColor()
+        If Not PickColor() Then Exit Sub
         pbHPY.BackColor = pb
         tHPYa.Text = a
         tHPYr.Text = r
@@ -616,7 +618,7 @@ Public Class Form1
     End Sub
 
     Private Sub pbHPX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbHPX.Click
-        PickColor()
+        If Not PickColor() Then Exit Sub
         pbHPX.BackColor = pb
         tHPXa.Text = a
         tHPXr.Text = r
@@ -625,7 +627,7 @@ Public Class Form1
     End Sub
 
     Private Sub pbHPF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbHPF.Click
-        PickColor()
+        If Not PickColor() Then Exit Sub
         pbHPF.BackColor = pb
         tHPFa.Text = a
         tHPFr.Text = r
@@ -634,7 +636,7 @@ Public Class Form1
     End Sub
 
     Private Sub pbMSB2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbMSB2.Click
-        PickColor()
+        If Not PickColor() Then Exit Sub
         pbMSB2.BackColor = pb
         tMSBa.Text = a
         tMSBr.Text = r
@@ -643,7 +645,7 @@ Public Class Form1
     End Sub
 
     Private Sub pbMSF2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbMSF2.Click
-        PickColor()
+        If Not PickColor() Then Exit Sub
         pbMSF2.BackColor = pb
         tMSFa.Text = a
         tMSFr.Text = r
@@ -652,7 +654,7 @@ Public Class Form1
     End Sub
 
     Private Sub pbMS2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbMS2.Click
-        PickColor()
+        If Not PickColor() Then Exit Sub
         pbMS2.BackColor = pb
         tMS1a.Text = a
         tMS1r.Text = r
@@ -661,7 +663,7 @@ Public Class Form1
     End Sub
 
     Private Sub pbMS2f_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbMS2f.Click
-        PickColor()
+        If Not PickColor() Then Exit Sub
         pbMS2f.BackColor = pb
         tMS1fa.Text = a
         tMS1fr.Text = r

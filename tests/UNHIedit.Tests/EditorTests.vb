@@ -66,6 +66,8 @@ Public Class EditorTests
                     d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = OpenFile
                     buttons.First(Function(b) b.Text = "Open").PerformClick()
                 End If
+            ElseIf d.Text = "Color" AndAlso PickRgb Is Nothing Then
+                buttons.First(Function(b) b.Text = "Cancel").PerformClick()
             ElseIf d.Text = "Color" Then
                 ' The dialog's red, green and blue boxes are the right column; it takes typed values.
                 Dim rgb = d.Controls.OfType(Of TextBox)().OrderBy(Function(b) b.Left).ThenBy(Function(b) b.Top).Skip(3).ToArray()
@@ -150,19 +152,25 @@ Public Class EditorTests
     End Sub
 
     <Fact>
-    Sub CancelledOpenKeepsTheOpenedTagForTheToolbarSave()
+    Sub CancelledOrTooShortOpenKeepsTheOpenedTagForTheToolbarSave()
         Dim tag = NewTag()
+        Dim tooShort = NewTag()
+        File.WriteAllBytes(tooShort, File.ReadAllBytes(tooShort).Take(783).ToArray())
         Run(Sub(f)
                 OpenFile = tag
                 f.ToolStripButton1.PerformClick()
                 OpenFile = Nothing
                 f.tSBr.Text = "7"
                 f.OpenunhiTagToolStripMenuItem.PerformClick()
+                Open(f, tooShort)
                 Assert.Equal("UNHI editor - " & Path.GetFileName(tag), f.Text)
                 Assert.Equal("7", f.tSBr.Text)
                 f.ToolStripButton3.PerformClick()
             End Sub)
         Assert.Equal(7, File.ReadAllBytes(tag)(194))
+        Assert.Equal(783, File.ReadAllBytes(tooShort).Length)
+        Assert.Equal({"Error: '" & Path.GetFileName(tooShort) & "' is too short to be a UNHI tag",
+                      "UNHI editor: Save of '" & Path.GetFileName(tag) & "' completed"}, Seen)
     End Sub
 
     <Fact>
@@ -183,8 +191,9 @@ Public Class EditorTests
 
     <Fact>
     Sub SaveReportsAMissingTagOrABadValueAndKeepsTheByte()
+        Const Failed = "Error: Make sure a tag is loaded and all values are numbers between zero and 255." & vbCrLf
         Run(Sub(f) f.SaveCurrentTagToolStripMenuItem.PerformClick())
-        Assert.Equal({"Error: Make sure a tag is loaded"}, Seen)
+        Assert.Equal({Failed & New ArgumentNullException("path").Message}, Seen)
 
         Dim tag = NewTag()
         Dim before = File.ReadAllBytes(tag)
@@ -194,7 +203,7 @@ Public Class EditorTests
                 f.SaveCurrentTagToolStripMenuItem.PerformClick()
             End Sub)
         Assert.Equal({"Error generating color previews: Make sure all of you values are valid numbers between zero and 255.",
-                      "Error: Make sure a tag is loaded"}, Seen)
+                      Failed & New OverflowException().Message}, Seen)
         Assert.Equal(before, File.ReadAllBytes(tag))
     End Sub
 
@@ -231,6 +240,10 @@ Public Class EditorTests
                     Assert.Equal({CStr(row + 200), CStr(row + 100), CStr(row), "255"}, Bgra.Select(Function(c) Box(f, boxes & c).Text))
                     Assert.Equal(Color.FromArgb(row, row + 100, row + 200).ToArgb(), Box(f, Rows(row).Pb).BackColor.ToArgb())
                 Next
+                PickRgb = Nothing
+                GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.pbSB, {EventArgs.Empty})
+                Assert.Equal({"200", "100", "0", "255"}, Bgra.Select(Function(c) Box(f, "tSB" & c).Text))
+                Assert.Equal(Color.FromArgb(0, 100, 200).ToArgb(), f.pbSB.BackColor.ToArgb())
             End Sub)
     End Sub
 
