@@ -5,18 +5,18 @@ Imports Microsoft.VisualBasic
 
 Public Class Form1
     ''' <summary>
-    ''' path is the file that save writes to and t is its file name for messages. a, r, g and b hold
+    ''' path is the file that save writes to and tagName is its file name for messages. a, r, g and b hold
     ''' the last colour from PickColor as text, ready to copy into a row's boxes.
     ''' </summary>
-    Public path, a, r, g, b, t As String
+    Public path, a, r, g, b, tagName As String
     ''' <summary>
     ''' Last colour returned by the colour dialog, applied to whichever preview box was clicked.
     ''' </summary>
-    Public pb As Color
+    Public pickedColor As Color
 
     ''' <summary>
     ''' Loads the 56 colour bytes of the chosen tag into the text boxes, then redraws every preview.
-    ''' A file too short to hold them all is refused before the title, t, path or any box changes.
+    ''' A file too short to hold them all is refused before the title, tagName, path or any box changes.
     ''' </summary>
     Private Sub OpenunhiTagToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenunhiTagToolStripMenuItem.Click
         Dim no As New OpenFileDialog
@@ -24,7 +24,7 @@ Public Class Form1
         Dim file2 As System.IO.FileInfo
         no.Filter = "Unit HUD Interface tags (*.unhi)|*.unhi|UNHI Meta files (*.unhi.meta)|*.unhi.meta"
         no.Title = "Open tag"
-        ' Cancelling leaves path, t and all boxes as they were, so a later save still targets the
+        ' Cancelling leaves path, tagName and all boxes as they were, so a later save still targets the
         ' previous tag.
         If no.ShowDialog = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
@@ -37,7 +37,7 @@ Public Class Form1
             Exit Sub
         End If
         Me.Text = "UNHI editor - " + oname
-        t = oname
+        tagName = oname
         path = no.FileName
         ' The stream is opened read-only and closed before the previews are built. The file is not
         ' held open between opening and saving.
@@ -488,9 +488,9 @@ Public Class Form1
                 File.WriteAllBytes(path, fs.ToArray())
             End Using
 
-            ' Reached only if all 56 writes succeeded. t is the name from the last open, not
+            ' Reached only if all 56 writes succeeded. tagName is the name from the last open, not
             ' re-read from path.
-            MsgBox("Save of '" + t + "' completed", MsgBoxStyle.OkOnly, "UNHI editor")
+            MsgBox("Save of '" + tagName + "' completed", MsgBoxStyle.OkOnly, "UNHI editor")
         Catch ex As Exception
             ' Every exception in the save lands here. That includes path still being Nothing
             ' before any tag is opened, as well as a bad value in one of the boxes.
@@ -515,7 +515,7 @@ Public Class Form1
         If savea.ShowDialog = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         End If
-        path = savea.SelectedPath + t
+        path = savea.SelectedPath + tagName
         SaveCurrentTagToolStripMenuItem.PerformClick()
 
     End Sub
@@ -528,7 +528,7 @@ Public Class Form1
     ''' </summary>
     Private Sub pbSB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbSB.Click
         If Not PickColor() Then Exit Sub
-        pbSB.BackColor = pb
+        pbSB.BackColor = pickedColor
         tSBa.Text = a
         tSBr.Text = r
         tSBg.Text = g
@@ -536,14 +536,14 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Shows the colour dialog and stores the choice in pb and in a, r, g, b as text. These fields
+    ''' Shows the colour dialog and stores the choice in pickedColor and in a, r, g, b as text. These fields
     ''' are set only when the dialog returns OK, and only then does it return True.
     ''' </summary>
     Function PickColor() As Boolean
         With ColorDialog1
             PickColor = .ShowDialog() = Windows.Forms.DialogResult.OK
             If PickColor Then
-                pb = .Color
+                pickedColor = .Color
                 ' ColorDialog has no alpha control, so a picked colour always gives an alpha of
                 ' 255 here.
                 a = .Color.A
@@ -556,7 +556,7 @@ Public Class Form1
 
     Private Sub pbSF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbSF.Click
         If Not PickColor() Then Exit Sub
-        pbSF.BackColor = pb
+        pbSF.BackColor = pickedColor
         tSFa.Text = a
         tSFr.Text = r
         tSFg.Text = g
@@ -565,7 +565,7 @@ Public Class Form1
 
     Private Sub pbSM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbSM.Click
         If Not PickColor() Then Exit Sub
-        pbSM.BackColor = pb
+        pbSM.BackColor = pickedColor
         tSMa.Text = a
         tSMr.Text = r
         tSMg.Text = g
@@ -574,7 +574,7 @@ Public Class Form1
 
     Private Sub pbSPM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbSPM.Click
         If Not PickColor() Then Exit Sub
-        pbSPM.BackColor = pb
+        pbSPM.BackColor = pickedColor
         tSPMa.Text = a
         tSPMr.Text = r
         tSPMg.Text = g
@@ -583,7 +583,7 @@ Public Class Form1
 
     Private Sub pbSPF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbSPF.Click
         If Not PickColor() Then Exit Sub
-        pbSPF.BackColor = pb
+        pbSPF.BackColor = pickedColor
         tSPFa.Text = a
         tSPFr.Text = r
         tSPFg.Text = g
@@ -592,7 +592,7 @@ Public Class Form1
 
     Private Sub pbSPD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbSPD.Click
         If Not PickColor() Then Exit Sub
-        pbSPD.BackColor = pb
+        pbSPD.BackColor = pickedColor
         tSPDa.Text = a
         tSPDr.Text = r
         tSPDg.Text = g
@@ -601,7 +601,7 @@ Public Class Form1
 
     Private Sub pbHPm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbHPm.Click
         If Not PickColor() Then Exit Sub
-        pbHPm.BackColor = pb
+        pbHPm.BackColor = pickedColor
         tHPma.Text = a
         tHPmr.Text = r
         tHPmg.Text = g
@@ -610,7 +610,7 @@ Public Class Form1
 
     Private Sub pbHPY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbHPY.Click
         If Not PickColor() Then Exit Sub
-        pbHPY.BackColor = pb
+        pbHPY.BackColor = pickedColor
         tHPYa.Text = a
         tHPYr.Text = r
         tHPYg.Text = g
@@ -619,7 +619,7 @@ Public Class Form1
 
     Private Sub pbHPX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbHPX.Click
         If Not PickColor() Then Exit Sub
-        pbHPX.BackColor = pb
+        pbHPX.BackColor = pickedColor
         tHPXa.Text = a
         tHPXr.Text = r
         tHPXg.Text = g
@@ -628,7 +628,7 @@ Public Class Form1
 
     Private Sub pbHPF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbHPF.Click
         If Not PickColor() Then Exit Sub
-        pbHPF.BackColor = pb
+        pbHPF.BackColor = pickedColor
         tHPFa.Text = a
         tHPFr.Text = r
         tHPFg.Text = g
@@ -637,7 +637,7 @@ Public Class Form1
 
     Private Sub pbMSB2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbMSB2.Click
         If Not PickColor() Then Exit Sub
-        pbMSB2.BackColor = pb
+        pbMSB2.BackColor = pickedColor
         tMSBa.Text = a
         tMSBr.Text = r
         tMSBg.Text = g
@@ -646,7 +646,7 @@ Public Class Form1
 
     Private Sub pbMSF2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbMSF2.Click
         If Not PickColor() Then Exit Sub
-        pbMSF2.BackColor = pb
+        pbMSF2.BackColor = pickedColor
         tMSFa.Text = a
         tMSFr.Text = r
         tMSFg.Text = g
@@ -655,7 +655,7 @@ Public Class Form1
 
     Private Sub pbMS2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbMS2.Click
         If Not PickColor() Then Exit Sub
-        pbMS2.BackColor = pb
+        pbMS2.BackColor = pickedColor
         tMS1a.Text = a
         tMS1r.Text = r
         tMS1g.Text = g
@@ -664,7 +664,7 @@ Public Class Form1
 
     Private Sub pbMS2f_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbMS2f.Click
         If Not PickColor() Then Exit Sub
-        pbMS2f.BackColor = pb
+        pbMS2f.BackColor = pickedColor
         tMS1fa.Text = a
         tMS1fr.Text = r
         tMS1fg.Text = g
