@@ -19,26 +19,25 @@ Public Class Form1
     ''' A file too short to hold them all is refused before the title, tagName, path or any box changes.
     ''' </summary>
     Private Sub OpenunhiTagToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenunhiTagToolStripMenuItem.Click
-        Dim no As New OpenFileDialog
+        Dim openDialog As New OpenFileDialog
         Dim oname As String
-        Dim file2 As System.IO.FileInfo
-        no.Filter = "Unit HUD Interface tags (*.unhi)|*.unhi|UNHI Meta files (*.unhi.meta)|*.unhi.meta"
-        no.Title = "Open tag"
+        Dim tagFile As System.IO.FileInfo
+        openDialog.Filter = "Unit HUD Interface tags (*.unhi)|*.unhi|UNHI Meta files (*.unhi.meta)|*.unhi.meta"
+        openDialog.Title = "Open tag"
         ' Cancelling leaves path, tagName and all boxes as they were, so a later save still targets the
         ' previous tag.
-        If no.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+        If openDialog.ShowDialog = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         End If
-        Dim file As String = no.FileName
-        file2 = New FileInfo(file)
-        oname = file2.Name
-        If file2.Length < 784 Then
+        tagFile = New FileInfo(openDialog.FileName)
+        oname = tagFile.Name
+        If tagFile.Length < 784 Then
             MsgBox("'" + oname + "' is too short to be a UNHI tag", , "Error")
             Exit Sub
         End If
         Me.Text = "UNHI editor - " + oname
         tagName = oname
-        path = no.FileName
+        path = openDialog.FileName
         ' The stream is opened read-only and closed before the previews are built. The file is not
         ' held open between opening and saving.
         Using NewFs1 As New FileStream(path, FileMode.Open, FileAccess.Read)
